@@ -196,4 +196,9 @@ Public Class JobTests
         Assert.Equal(1, both.Count)
         Assert.Equal("tbbillDataTable", type.Attributes.Cast(Of XmlSchemaAttribute)().Single(Function(a) a.Name = "tableTypeName").FixedValue)
     End Sub
+
+    <Fact>
+    Public Sub ConnectionStringSettingGivesTheAccessDatabase()
+        Assert.Equal("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\fitness.accdb", My.Settings.fitnessConnectionString)
+    End Sub
 End Class
